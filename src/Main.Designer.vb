@@ -315,7 +315,7 @@ Partial Class Main
         Me.lblAnswer.ForeColor = System.Drawing.Color.Black
         Me.lblAnswer.Location = New System.Drawing.Point(211, 128)
         Me.lblAnswer.Name = "lblAnswer"
-        Me.lblAnswer.Size = New System.Drawing.Size(116, 33)
+        Me.lblAnswer.Size = New System.Drawing.Size(116, 34)
         Me.lblAnswer.TabIndex = 22
         Me.lblAnswer.Text = "999"
         Me.lblAnswer.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -334,7 +334,7 @@ Partial Class Main
         Me.Label7.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.Location = New System.Drawing.Point(117, 70)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(116, 33)
+        Me.Label7.Size = New System.Drawing.Size(116, 34)
         Me.Label7.TabIndex = 20
         Me.Label7.Text = "x"
         Me.Label7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -344,7 +344,7 @@ Partial Class Main
         Me.lNumber2.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lNumber2.Location = New System.Drawing.Point(211, 70)
         Me.lNumber2.Name = "lNumber2"
-        Me.lNumber2.Size = New System.Drawing.Size(116, 33)
+        Me.lNumber2.Size = New System.Drawing.Size(116, 34)
         Me.lNumber2.TabIndex = 19
         Me.lNumber2.Text = "999"
         Me.lNumber2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -354,7 +354,7 @@ Partial Class Main
         Me.lNumber1.Font = New System.Drawing.Font("Arial", 21.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lNumber1.Location = New System.Drawing.Point(211, 28)
         Me.lNumber1.Name = "lNumber1"
-        Me.lNumber1.Size = New System.Drawing.Size(116, 33)
+        Me.lNumber1.Size = New System.Drawing.Size(116, 34)
         Me.lNumber1.TabIndex = 18
         Me.lNumber1.Text = "999"
         Me.lNumber1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -383,7 +383,7 @@ Partial Class Main
         '
         Me.lTotal.Location = New System.Drawing.Point(204, 34)
         Me.lTotal.Name = "lTotal"
-        Me.lTotal.Size = New System.Drawing.Size(98, 13)
+        Me.lTotal.Size = New System.Drawing.Size(98, 14)
         Me.lTotal.TabIndex = 5
         Me.lTotal.Text = "0"
         '
@@ -391,7 +391,7 @@ Partial Class Main
         '
         Me.lAccuracy.Location = New System.Drawing.Point(204, 50)
         Me.lAccuracy.Name = "lAccuracy"
-        Me.lAccuracy.Size = New System.Drawing.Size(93, 13)
+        Me.lAccuracy.Size = New System.Drawing.Size(93, 14)
         Me.lAccuracy.TabIndex = 4
         Me.lAccuracy.Text = "0"
         '
@@ -399,7 +399,7 @@ Partial Class Main
         '
         Me.lResponseTime.Location = New System.Drawing.Point(204, 66)
         Me.lResponseTime.Name = "lResponseTime"
-        Me.lResponseTime.Size = New System.Drawing.Size(98, 13)
+        Me.lResponseTime.Size = New System.Drawing.Size(98, 14)
         Me.lResponseTime.TabIndex = 3
         Me.lResponseTime.Text = "0"
         '
@@ -475,7 +475,7 @@ Partial Class Main
         Me.lScore.ForeColor = System.Drawing.Color.Green
         Me.lScore.Location = New System.Drawing.Point(204, 15)
         Me.lScore.Name = "lScore"
-        Me.lScore.Size = New System.Drawing.Size(98, 13)
+        Me.lScore.Size = New System.Drawing.Size(98, 14)
         Me.lScore.TabIndex = 7
         Me.lScore.Text = "0"
         '
