@@ -222,6 +222,9 @@ Public Class Main
         On Error Resume Next
 
         tmrSeconds.Enabled = False
+        ' An empty or non-number answer fails to convert and leaves 0, which no product equals, so
+        ' it counts as wrong.
+        USER_ANSWER = 0
         USER_ANSWER = Int(tAnswer.Text)
         ' Time is added for wrong answers too, so the average covers every answered question.
         ' Skipped questions add nothing.
