@@ -48,7 +48,7 @@ Public Class Main
         OPEN_ORDERING_URL()
     End Sub
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles ORDERBUTTON.Click
+    Private Sub ORDERBUTTON_Click(sender As System.Object, e As System.EventArgs) Handles ORDERBUTTON.Click
         OPEN_ORDERING_URL()
     End Sub
 
@@ -195,7 +195,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
         ' Button1 serves as both check and next. A visible answer box means a question is still
         ' open.
