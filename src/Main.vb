@@ -160,7 +160,7 @@ Public Class Main
         Application.DoEvents()
 
         ' The largest product, 9999 * 9999 = 99,980,001, still fits in an Integer.
-        REAL_ANSWER = Int(number1 * number2)
+        REAL_ANSWER = number1 * number2
         ' The answer label sits under the answer box, which is placed just below. It shows only
         ' after Check_Answer hides the box.
         lblAnswer.Text = REAL_ANSWER.ToString
