@@ -233,7 +233,6 @@ Public Class Main
         TOTAL_CALCULATIONS += 1
 
         lYourAnswer.Text = "You answered " & USER_ANSWER
-        Dim score_to_add As Integer
 
         If USER_ANSWER = REAL_ANSWER Then
             TOTAL_CORRECT += 1
@@ -244,11 +243,8 @@ Public Class Main
             lYourAnswer.ForeColor = lblAnswer.ForeColor
             Say(USER_ANSWER & " is correct! : " & lNumber1.Text & " * " & lNumber2.Text & " = " & REAL_ANSWER.ToString)
 
-            score_to_add = 0
             ' Each correct answer scores twice the level, e.g. 6 points at level 3.
-            score_to_add = difficulty_level() * 2
-
-            TOTAL_SCORE += score_to_add
+            TOTAL_SCORE += difficulty_level() * 2
 
 
         Else
